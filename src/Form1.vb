@@ -11,7 +11,7 @@ Public Class Form1
         ' A result of 1 is DialogResult.OK, so a cancelled dialog leaves the grid untouched.
         If odl.ShowDialog <> 1 Then Exit Sub
 
-        Dim x As Integer = 0
+        Dim x As Integer = dgv.Rows.Count - 1
         Dim read() As String
 
         read = File.ReadAllLines(odl.FileName)
@@ -121,7 +121,7 @@ Public Class Form1
         Dim con As New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & odl.FileName & ";Extended Properties=""Excel 12.0;HDR=NO""")
         con.Open()
         For i = 0 To con.GetSchema("Tables").Rows.Count - 1
-            If con.GetSchema("Tables").Rows.Item(i).Item(2).ToString.Substring(con.GetSchema("Tables").Rows.Item(i).Item(2).ToString.Length - 1, 1) <> "$" Then
+            If con.GetSchema("Tables").Rows.Item(i).Item(2).ToString.Substring(con.GetSchema("Tables").Rows.Item(i).Item(2).ToString.Length - 1, 1) = "$" Then
                 Form2.ListBox1.Items.Add(con.GetSchema("Tables").Rows.Item(i).Item(2).ToString)
             End If
         Next

@@ -8,6 +8,7 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbConnection
         Friend ReadOnly Provider As String
         Friend ReadOnly DataSource As String
+        Private workbook As DataSet
 
         Public Sub New(ByVal connectionString As String)
             Dim builder As New Common.DbConnectionStringBuilder()
@@ -60,9 +61,11 @@ Namespace Global.System.Data.OleDb
             Return table
         End Function
 
-        ' Each worksheet is the table "Name$", as ACE names it.
+        ' Each worksheet is the table "Name$", as ACE names it. Read once a connection: Form1 asks for
+        ' the schema several times a sheet.
         Friend Function ReadWorkbook() As DataSet
-            Dim workbook As New DataSet
+            If workbook IsNot Nothing Then Return workbook
+            workbook = New DataSet
             Using stream = IO.File.OpenRead(DataSource), reader = ExcelReaderFactory.CreateReader(stream)
                 Do
                     Dim sheet = workbook.Tables.Add(reader.Name & "$")

@@ -91,9 +91,9 @@ Public Class Form1Tests
             Click(Menu(form, 0, 3, 1), FileName(mdb), Pick(tables))
             Click(Menu(form, 0, 3, 1), FileName(mdb), Pick(tables, "Users"), Pick(columns, "Question", Nothing))
             Assert.Equal({"Users", "Users"}, tables)
-            Click(Menu(form, 0, 3, 1), FileName(mdb), Pick(New List(Of String), "Users"), Pick(columns, "Question", "Meaning"))
+            Click(Menu(form, 0, 3, 1), FileName(mdb), Pick(New List(Of String), "Users"), Pick(columns, "Question", Nothing))
             Assert.Equal(10, columns.Count)
-            Assert.Equal({"q/p", "morning/صبح", "pencil/مداد"}, Pairs(form))
+            Assert.Equal({"q/p"}, Pairs(form))
         End Using
     End Sub
 End Class

@@ -25,8 +25,8 @@ Partial Class Form1
         Me.بازکردنToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ذخیرهToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.تبدیلToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ازاکسلToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ازاکسسToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ازاکسسToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.کمکToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.دربارهToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.dgv = New System.Windows.Forms.DataGridView()
@@ -70,22 +70,22 @@ Partial Class Form1
         '
         'تبدیلToolStripMenuItem
         '
-        Me.تبدیلToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ازاکسسToolStripMenuItem, Me.ازاکسسToolStripMenuItem1})
+        Me.تبدیلToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ازاکسلToolStripMenuItem, Me.ازاکسسToolStripMenuItem})
         Me.تبدیلToolStripMenuItem.Name = "تبدیلToolStripMenuItem"
         Me.تبدیلToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.تبدیلToolStripMenuItem.Text = "تبدیل"
+        '
+        'ازاکسلToolStripMenuItem
+        '
+        Me.ازاکسلToolStripMenuItem.Name = "ازاکسلToolStripMenuItem"
+        Me.ازاکسلToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.ازاکسلToolStripMenuItem.Text = "از اکسل"
         '
         'ازاکسسToolStripMenuItem
         '
         Me.ازاکسسToolStripMenuItem.Name = "ازاکسسToolStripMenuItem"
         Me.ازاکسسToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.ازاکسسToolStripMenuItem.Text = "از اکسل"
-        '
-        'ازاکسسToolStripMenuItem1
-        '
-        Me.ازاکسسToolStripMenuItem1.Name = "ازاکسسToolStripMenuItem1"
-        Me.ازاکسسToolStripMenuItem1.Size = New System.Drawing.Size(152, 22)
-        Me.ازاکسسToolStripMenuItem1.Text = "از اکسس"
+        Me.ازاکسسToolStripMenuItem.Text = "از اکسس"
         '
         'کمکToolStripMenuItem
         '
@@ -160,8 +160,8 @@ Partial Class Form1
     Friend WithEvents بازکردنToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ذخیرهToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents تبدیلToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ازاکسلToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ازاکسسToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ازاکسسToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents dgv As System.Windows.Forms.DataGridView
     Friend WithEvents odl As System.Windows.Forms.OpenFileDialog
     Friend WithEvents soal As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -54,7 +54,7 @@ Public Class Form1
         File.WriteAllLines(sfd.FileName, save)
     End Sub
 
-    Private Sub ازاکسسToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ازاکسسToolStripMenuItem1.Click
+    Private Sub ازاکسسToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ازاکسسToolStripMenuItem.Click
         odl.Filter = "mdb|*.mdb|all|*.*"
         If odl.ShowDialog <> 1 Then Exit Sub
 
@@ -113,7 +113,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub ازاکسسToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ازاکسسToolStripMenuItem.Click
+    Private Sub ازاکسلToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ازاکسلToolStripMenuItem.Click
         odl.Filter = "All Excel Files| *.xl*"
         If odl.ShowDialog <> 1 Then Exit Sub
 

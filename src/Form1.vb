@@ -8,8 +8,8 @@ Public Class Form1
     Private Sub بازکردنToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles بازکردنToolStripMenuItem.Click
         odl.Filter = "qualatro|*.qualatro|all|*.*"
         odl.FileName = "dic"
-        ' A result of 1 is DialogResult.OK, so a cancelled dialog leaves the grid untouched.
-        If odl.ShowDialog <> 1 Then Exit Sub
+        ' A cancelled dialog leaves the grid untouched.
+        If odl.ShowDialog <> DialogResult.OK Then Exit Sub
 
         Dim x As Integer = dgv.Rows.Count - 1
         Dim read() As String
@@ -33,7 +33,7 @@ Public Class Form1
     Private Sub ذخیرهToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ذخیرهToolStripMenuItem.Click
         sfd.Filter = "qualatro|*.qualatro"
         sfd.FileName = "dic"
-        If sfd.ShowDialog <> 1 Then Exit Sub
+        If sfd.ShowDialog <> DialogResult.OK Then Exit Sub
 
         ' Skipped rows leave entries at Nothing, which are written as blank lines. Those lines
         ' have no "|", so Open ignores them.
@@ -56,7 +56,7 @@ Public Class Form1
 
     Private Sub ازاکسسToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ازاکسسToolStripMenuItem.Click
         odl.Filter = "mdb|*.mdb|all|*.*"
-        If odl.ShowDialog <> 1 Then Exit Sub
+        If odl.ShowDialog <> DialogResult.OK Then Exit Sub
 
         Dim con As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & odl.FileName)
         con.Open()
@@ -115,7 +115,7 @@ Public Class Form1
 
     Private Sub ازاکسلToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ازاکسلToolStripMenuItem.Click
         odl.Filter = "All Excel Files| *.xl*"
-        If odl.ShowDialog <> 1 Then Exit Sub
+        If odl.ShowDialog <> DialogResult.OK Then Exit Sub
 
         ' With HDR=NO the first sheet row is data, and columns are named F1, F2 and so on.
         Dim con As New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & odl.FileName & ";Extended Properties=""Excel 12.0;HDR=NO""")

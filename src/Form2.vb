@@ -3,7 +3,7 @@ Public Class Form2
     ' emptied for the next import, whose caller fills it again.
     Public Function tbentekhab() As String
         Dim entekhab As String = "hichi"
-        If Me.ShowDialog = 1 And ListBox1.SelectedIndex <> -1 Then entekhab = ListBox1.SelectedItem.ToString
+        If Me.ShowDialog = DialogResult.OK And ListBox1.SelectedIndex <> -1 Then entekhab = ListBox1.SelectedItem.ToString
         ListBox1.Items.Clear()
         Return entekhab
     End Function

@@ -3,7 +3,7 @@ Public Class Form3
     ' has no choice or the dialog is closed. Both lists are emptied for the next import.
     Public Function cbentekhab() As String
         Dim entekhab As String = "hichi"
-        If Me.ShowDialog = 1 And ListBox1.SelectedIndex <> -1 And ListBox2.SelectedIndex <> -1 Then entekhab = ListBox1.SelectedItem & "+" & ListBox2.SelectedItem
+        If Me.ShowDialog = DialogResult.OK And ListBox1.SelectedIndex <> -1 And ListBox2.SelectedIndex <> -1 Then entekhab = ListBox1.SelectedItem & "+" & ListBox2.SelectedItem
         ListBox1.Items.Clear()
         ListBox2.Items.Clear()
         Return entekhab

@@ -21,8 +21,8 @@ Public Class Form1
             ' split is at the first "|", so "a|b|c" gives "a" and "b|c".
             If read(i).IndexOf("|") > 0 Then
                 dgv.Rows.Add()
-                dgv(0, x).Value = read(i).ToString.Substring(0, read(i).IndexOf("|"))
-                dgv(1, x).Value = read(i).ToString.Substring(read(i).IndexOf("|") + 1)
+                dgv(0, x).Value = read(i).Substring(0, read(i).IndexOf("|"))
+                dgv(1, x).Value = read(i).Substring(read(i).IndexOf("|") + 1)
                 x = x + 1
             End If
         Next
